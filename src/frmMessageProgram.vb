@@ -20,8 +20,8 @@ Public Class frmMessageProgram
                               Handles btnRadioButtons.Click
 
     'Display appropriate message based on which radio button is checked
-    If rdoMessage1.Checked Then lblMessages.Text = message1
     ' No radio button starts checked, so until one is picked this button leaves the box unchanged.
+    If rdoMessage1.Checked Then lblMessages.Text = message1
     If rdoMessage2.Checked Then lblMessages.Text = message2
     If rdoMessage3.Checked Then lblMessages.Text = message3
 
@@ -44,9 +44,9 @@ Public Class frmMessageProgram
                              Handles btnScrollbar.Click
 
     'Display message based on which scroll bar position setting
-    If vsbMessages.Value = 1 Then lblMessages.Text = message1
     ' Minimum 1, Maximum 3 and LargeChange 1 let Value reach 3 - 1 + 1 = 3, so exactly one branch
     ' always matches.
+    If vsbMessages.Value = 1 Then lblMessages.Text = message1
     If vsbMessages.Value = 2 Then lblMessages.Text = message2
     If vsbMessages.Value = 3 Then lblMessages.Text = message3
 
@@ -138,11 +138,11 @@ Public Class frmMessageProgram
     Randomize()
 
     'Generate random number between 1 and 3, inclusive
+    ' Rnd is below 1, so 0.99 gives Int(2.97) + 1 = 3 and 0 gives 1.
     RandomNumber = Int(Rnd() * 3) + 1
 
     'Display the random message
     If RandomNumber = 1 Then
-      ' Rnd is below 1, so 0.99 gives Int(2.97) + 1 = 3 and 0 gives 1.
       lblMessages.Text = message1
     End If
     If RandomNumber = 2 Then

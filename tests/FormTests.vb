@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs of ../shared/jobs.md through the forms as the program joins them: My.Application makes
+''' The program's jobs through the forms as the program joins them: My.Application makes
 ''' frmPassword, which hands on to My.Forms' frmMessageProgram. Exit (End) and About (a modal MsgBox)
 ''' are checked by running the program, not here.
 ''' </summary>
